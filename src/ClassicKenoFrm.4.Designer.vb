@@ -1,0 +1,4 @@
+Partial Class ClassicKenoFrm
+    Inherits System.Windows.Forms.Form
+
+End Class
