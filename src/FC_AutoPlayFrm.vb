@@ -3,7 +3,7 @@ Public Class FC_AutoPlayFrm
     Private dMaxAutoPlays As Double
     Private MinAutoPlays As Double
     Private FastModeONOFF(1) As PictureBox
-    Private Sub AutoCancelButton_MouseDown(ByVal Button As Integer, ByVal Shift As Integer, ByVal X As Single, ByVal Y As Single)
+    Private Sub AutoCancelButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles AutoCancelButton.MouseDown
         AutoCancelButton.Image = My.Resources.FC_cancelautodown
     End Sub
     Public Sub RefreshAutoPlay(ByVal ACredits As Double, ByVal ATotalBet As Integer)

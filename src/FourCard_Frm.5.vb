@@ -515,7 +515,7 @@ Partial Public Class FourCard_Frm
     End Sub
 #End Region
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         GenerateNumbers()
 
         For lpx = 0 To 79
@@ -760,4 +760,408 @@ Partial Public Class FourCard_Frm
         TotalCreditsBet_Label.Text = Format(dTotalKenoLost, "###,###,###,##0")
         TotalCreditsWon_Label.Text = Format(dTotalKenoWon, "###,###,###,##0")
     End Sub
+
+#Region "Board, Cards and Buttons"
+    ''' <summary>
+    ''' The 80 spots take clicks only while a card is being marked.
+    ''' </summary>
+    Private Sub DisableBoard()
+        For lpx = 0 To 79
+            MainPicBox(lpx).Enabled = False
+        Next
+    End Sub
+
+    Private Sub DisableCards()
+        bMarkingCards = False
+        bMarkingNumbers = False
+        For lpx = 0 To 4
+            MarkEmOptionsImage(lpx).Visible = False
+        Next
+        For lpx = 0 To 3
+            CardLight(lpx).Image = Nothing
+        Next
+    End Sub
+
+    Private Sub DisableBetClear()
+        BetOne_Button.Enabled = False
+        BetOne_Button.Image = Nothing
+        BetMax_Button.Enabled = False
+        BetMax_Button.Image = Nothing
+        For lpx = 0 To 4
+            MarkEmOptionsImage(lpx).Enabled = False
+        Next
+    End Sub
+
+    Private Sub DisableLowerButtons()
+        bLowerIsEnabled = False
+        DisableBetClear()
+        MarkCards_Button.Enabled = False
+        MarkCards_Button.Image = My.Resources.FC_markcardsdim
+        Start_Button.Enabled = False
+        Start_Button.Image = Nothing
+        CashOut_Button.Enabled = False
+        CashOut_Button.Image = Nothing
+        AutoPlay_Button.Enabled = False
+        AutoPlay_Button.Image = Nothing
+    End Sub
+
+    ''' <summary>
+    ''' Betting needs a card with at least two spots and credit beyond the bet; Start and Auto Play
+    ''' need a bet that the credits cover.
+    ''' </summary>
+    Private Sub EnableLowerButtons()
+        Dim bCanBet As Boolean
+        bLowerIsEnabled = True
+        iTotalBet = 0
+        For lpx = 0 To 3
+            iTotalBet += iAmountBetPerBoard(lpx)
+            If iTotalSpotsPerCard(lpx) > 1 Then bCanBet = True
+        Next
+        AmountBet_Label.Text = iTotalBet
+        MarkCards_Button.Enabled = True
+        MarkCards_Button.Image = My.Resources.FC_markcardslit
+        CashOut_Button.Enabled = True
+        CashOut_Button.Image = My.Resources.FC_cashoutlit_copy
+        BetOne_Button.Enabled = bCanBet And dCredits > iTotalBet
+        BetOne_Button.Image = IIf(BetOne_Button.Enabled, My.Resources.FC_betonelit, Nothing)
+        BetMax_Button.Enabled = BetOne_Button.Enabled
+        BetMax_Button.Image = IIf(BetMax_Button.Enabled, My.Resources.FC_betmaxlit, Nothing)
+        Start_Button.Enabled = iTotalBet > 0 And dCredits >= iTotalBet
+        Start_Button.Image = IIf(Start_Button.Enabled, My.Resources.FC_startlit, Nothing)
+        AutoPlay_Button.Enabled = Start_Button.Enabled
+        AutoPlay_Button.Image = IIf(AutoPlay_Button.Enabled, My.Resources.FC_autoplaylit, Nothing)
+        For lpx = 0 To 4
+            MarkEmOptionsImage(lpx).Enabled = True
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Shows a spot's marks: on the main board the card's own check, or the shared check when
+    ''' several cards hold it, and the small check on each card's mini-board.
+    ''' </summary>
+    Private Sub ShowSpot(ByVal Spot As Integer)
+        MainPicBox(Spot).Image = Nothing
+        For picnum = 0 To 3
+            rBoxLocation.X = XHolder(picnum, Spot)
+            rBoxLocation.Y = YHolder(picnum, Spot)
+            If bSpotsMarked(picnum, Spot) Then
+                If iMarkedTotal(Spot) > 1 Then
+                    MainPicBox(Spot).Image = MultiMarkedCheck
+                Else
+                    MainPicBox(Spot).Image = MarkedCardsChecks(picnum)
+                End If
+                Me.CreateGraphics.DrawImageUnscaledAndClipped(SmallMarkedCheck, rBoxLocation)
+            Else
+                Invalidate(rBoxLocation)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Toggles a spot on a card. Marking stops at iMaxMarked spots, and a card left with fewer
+    ''' than two spots loses its bet.
+    ''' </summary>
+    Private Sub MarkSpot(ByVal Card As Integer, ByVal Spot As Integer)
+        If bSpotsMarked(Card, Spot) Then
+            bSpotsMarked(Card, Spot) = False
+            iAmountMarked(Card, Spot) = 0
+            iTotalSpotsPerCard(Card) -= 1
+            iMarkedTotal(Spot) -= 1
+            If iTotalSpotsPerCard(Card) < 2 Then iAmountBetPerBoard(Card) = 0
+        ElseIf iTotalSpotsPerCard(Card) < iMaxMarked Then
+            bSpotsMarked(Card, Spot) = True
+            iAmountMarked(Card, Spot) = 1
+            iTotalSpotsPerCard(Card) += 1
+            iMarkedTotal(Spot) += 1
+        Else
+            Exit Sub
+        End If
+        ShowSpot(Spot)
+    End Sub
+
+    Private Sub MainPicBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainPicBox0.Click, MainPicBox1.Click, MainPicBox2.Click, MainPicBox3.Click, MainPicBox4.Click, MainPicBox5.Click, MainPicBox6.Click, MainPicBox7.Click, MainPicBox8.Click, MainPicBox9.Click, _
+            MainPicBox10.Click, MainPicBox11.Click, MainPicBox12.Click, MainPicBox13.Click, MainPicBox14.Click, MainPicBox15.Click, MainPicBox16.Click, MainPicBox17.Click, MainPicBox18.Click, MainPicBox19.Click, _
+            MainPicBox20.Click, MainPicBox21.Click, MainPicBox22.Click, MainPicBox23.Click, MainPicBox24.Click, MainPicBox25.Click, MainPicBox26.Click, MainPicBox27.Click, MainPicBox28.Click, MainPicBox29.Click, _
+            MainPicBox30.Click, MainPicBox31.Click, MainPicBox32.Click, MainPicBox33.Click, MainPicBox34.Click, MainPicBox35.Click, MainPicBox36.Click, MainPicBox37.Click, MainPicBox38.Click, MainPicBox39.Click, _
+            MainPicBox40.Click, MainPicBox41.Click, MainPicBox42.Click, MainPicBox43.Click, MainPicBox44.Click, MainPicBox45.Click, MainPicBox46.Click, MainPicBox47.Click, MainPicBox48.Click, MainPicBox49.Click, _
+            MainPicBox50.Click, MainPicBox51.Click, MainPicBox52.Click, MainPicBox53.Click, MainPicBox54.Click, MainPicBox55.Click, MainPicBox56.Click, MainPicBox57.Click, MainPicBox58.Click, MainPicBox59.Click, _
+            MainPicBox60.Click, MainPicBox61.Click, MainPicBox62.Click, MainPicBox63.Click, MainPicBox64.Click, MainPicBox65.Click, MainPicBox66.Click, MainPicBox67.Click, MainPicBox68.Click, MainPicBox69.Click, _
+            MainPicBox70.Click, MainPicBox71.Click, MainPicBox72.Click, MainPicBox73.Click, MainPicBox74.Click, MainPicBox75.Click, MainPicBox76.Click, MainPicBox77.Click, MainPicBox78.Click, MainPicBox79.Click
+        MarkSpot(iActiveCard, Array.IndexOf(MainPicBox, sender))
+        ResetDisplays()
+        EnableLowerButtons()
+    End Sub
+
+    ''' <summary>
+    ''' Each click lights the next card in turn (red, blue, yellow, green), uncovers it and turns
+    ''' the board and the five marking options on.
+    ''' </summary>
+    Private Sub MarkCards_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MarkCards_Button.Click
+        If bMarkingCards Then iActiveCard = (iActiveCard + 1) Mod 4
+        If bReset Then
+            bReset = False
+            ResetBoard()
+        End If
+        bMarkingCards = True
+        bMarkingNumbers = True
+        For lpx = 0 To 3
+            CardLight(lpx).Image = Nothing
+        Next
+        CoverPanel(iActiveCard).Visible = False
+        CardLight(iActiveCard).Visible = True
+        CardLight(iActiveCard).Image = CardLightImage(iActiveCard)
+        For lpx = 0 To 4
+            MarkEmOptionsImage(lpx).Visible = True
+        Next
+        MarkingDisplayCaption.Text = "Marking Card " & (iActiveCard + 1)
+        For lpx = 0 To 79
+            MainPicBox(lpx).Enabled = True
+        Next
+    End Sub
+
+    Private Sub MarkCards_Button_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MarkCards_Button.MouseDown
+        MarkCards_Button.Image = My.Resources.FC_markcardsdown
+    End Sub
+
+    Private Sub MarkCards_Button_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MarkCards_Button.MouseUp
+        MarkCards_Button.Image = My.Resources.FC_markcardslit
+    End Sub
+
+    ''' <summary>
+    ''' 0 Clear This Card, 1 Clear All Cards, 2 Mark All Same, 3 Random All, 4 Random This Board.
+    ''' A card marked at random gets as many fresh spots as it held.
+    ''' </summary>
+    Private Sub MarkEmOptionsImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MarkEmOptionsImage0.Click, MarkEmOptionsImage1.Click, MarkEmOptionsImage2.Click, MarkEmOptionsImage3.Click, MarkEmOptionsImage4.Click
+        Dim iOption As Integer = Array.IndexOf(MarkEmOptionsImage, sender)
+        Dim iCount As Integer
+        bAutoMarking = True
+        For card = 0 To 3
+            If (iOption = 0 Or iOption = 4) And card <> iActiveCard Then Continue For
+            If iOption = 2 And card = iActiveCard Then Continue For
+            iCount = iTotalSpotsPerCard(card)
+            For lpx = 0 To 79
+                If bSpotsMarked(card, lpx) Then MarkSpot(card, lpx)
+            Next
+            If iOption = 2 Then
+                For lpx = 0 To 79
+                    If bSpotsMarked(iActiveCard, lpx) Then MarkSpot(card, lpx)
+                Next
+            ElseIf iOption > 2 Then
+                GenerateNumbersA()
+                For lpx = 0 To iCount - 1
+                    MarkSpot(card, iDrawNumbersA(lpx))
+                Next
+            End If
+        Next
+        bAutoMarking = False
+        ResetDisplays()
+        EnableLowerButtons()
+    End Sub
+
+    ''' <summary>
+    ''' Adds one credit to each card that has at least two spots, up to iMaxBet, while the credits
+    ''' cover the whole bet. Returns False when no card could be raised.
+    ''' </summary>
+    Private Function RaiseBets() As Boolean
+        Dim bRaised As Boolean
+        For lpx = 0 To 3
+            If iTotalSpotsPerCard(lpx) > 1 And iAmountBetPerBoard(lpx) < iMaxBet And iTotalBet < dCredits Then
+                iAmountBetPerBoard(lpx) += 1
+                iTotalBet += 1
+                bRaised = True
+            End If
+        Next
+        ResetDisplays()
+        AmountBet_Label.Text = iTotalBet
+        Return bRaised
+    End Function
+
+    Private Sub BetOne_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BetOne_Button.Click
+        If Not RaiseBets() Then CenterStatus_Label.Text = "Mark at least two spots on a card to bet"
+        EnableLowerButtons()
+    End Sub
+
+    Private Sub BetOne_Button_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BetOne_Button.MouseDown
+        BetOne_Button.Image = My.Resources.FC_betonedown
+    End Sub
+
+    Private Sub BetOne_Button_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BetOne_Button.MouseUp
+        If BetOne_Button.Enabled Then BetOne_Button.Image = My.Resources.FC_betonelit
+    End Sub
+
+    ''' <summary>
+    ''' Counts the bets up to the maximum, then plays, as ClassicKenoFrm's Bet Max does.
+    ''' </summary>
+    Private Sub BetMax_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BetMax_Button.Click
+        DisableLowerButtons()
+        Do While RaiseBets()
+            delay(8)
+        Loop
+        EnableLowerButtons()
+        If Start_Button.Enabled Then Start_Button_Click(Start_Button, e)
+    End Sub
+
+    Private Sub BetMax_Button_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BetMax_Button.MouseDown
+        BetMax_Button.Image = My.Resources.FC_betmaxdown
+    End Sub
+
+    Private Sub BetMax_Button_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles BetMax_Button.MouseUp
+        If BetMax_Button.Enabled Then BetMax_Button.Image = My.Resources.FC_betmaxlit
+    End Sub
+#End Region
+
+#Region "DealEm"
+    ''' <summary>
+    ''' Draws the 20 numbers from iDrawNumbers, marks the hits on each card and pays each card its
+    ''' bet times dPay(spots - 1, hits - 1). In fast auto play the balls come without delay or
+    ''' sound and the win is not counted up.
+    ''' </summary>
+    Private Sub DealEm()
+        Dim iNumber As Integer
+        Dim dWon As Double
+        Dim bQuiet As Boolean = bAutoPlayMode And bFastMode
+        bPayNow = False
+        For y = 0 To iDrawAmount
+            iNumber = iDrawNumbers(y)
+            If iMarkedTotal(iNumber) > 0 Then
+                For card = 0 To 3
+                    If bSpotsMarked(card, iNumber) Then
+                        iTotalSpotsHit(card) += 1
+                        MainPicBox(iNumber).Image = IIf(iMarkedTotal(iNumber) > 1, MultiMarkedHit, HitChecks(card))
+                        rBoxLocation.X = XHolder(card, iNumber)
+                        rBoxLocation.Y = YHolder(card, iNumber)
+                        Me.CreateGraphics.DrawImageUnscaledAndClipped(SmallHitCheck, rBoxLocation)
+                        SpotsHitCards_Label(card).Text = iTotalSpotsHit(card)
+                    End If
+                Next
+                If bSoundEnabled And Not bQuiet Then PlaySound("hit_sound.dat")
+            Else
+                MainPicBox(iNumber).Image = DrawnNumberImageList.Images(iNumber)
+                If bSoundEnabled And Not bQuiet Then PlaySound("draw_sound.dat")
+            End If
+            If Not bQuiet Then delay(lGameSpeed)
+        Next
+
+        For card = 0 To 3
+            If iAmountBetPerBoard(card) > 0 And iTotalSpotsHit(card) > 0 Then
+                dAmountWonPerBoard(card) = iAmountBetPerBoard(card) * dPay(iTotalSpotsPerCard(card) - 1, iTotalSpotsHit(card) - 1)
+                If dAmountWonPerBoard(card) > 0 Then
+                    AmountWonCards_Label(card).Text = dAmountWonPerBoard(card)
+                    SpotsHitCards_Label(card).ForeColor = Color.Red
+                    ' Catching every spot of five or more is a top prize.
+                    If iTotalSpotsHit(card) = iTotalSpotsPerCard(card) And iTotalSpotsPerCard(card) > 4 Then
+                        JackPotPic.Visible = True
+                        JackPotTimer.Enabled = True
+                    End If
+                End If
+                dWon += dAmountWonPerBoard(card)
+            End If
+        Next
+
+        ' The win counts up into the credits; Space (bPayNow) skips the count.
+        If dWon > 0 And Not bQuiet Then
+            For iLoop = 0 To dWon
+                If bSoundEnabled Then PlaySound("coins.dat")
+                TotalWon_Label.Text = iLoop
+                Credits_Label.Text = Format((dCredits + iLoop) / 4, "$###,###,###,###,###,##0.00")
+                delay(10)
+                If bPayNow Then Exit For
+            Next
+        End If
+        dCredits += dWon
+        dTotalWon += dWon
+        dTotalKenoWon += dWon
+        TotalWon_Label.Text = dWon
+        Credits_Label.Text = Format(dCredits / 4, "$###,###,###,###,###,##0.00")
+    End Sub
+
+    Private Sub JackPotTimer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles JackPotTimer.Tick
+        Static iFrame As Integer
+        iFrame = (iFrame + 1) Mod 8
+        JackPotPic.Image = JackPotImage(iFrame)
+    End Sub
+#End Region
+
+#Region "Auto Play"
+    ''' <summary>
+    ''' Opens the auto-play dialog for the current bet and plays the chosen number of rounds. The
+    ''' dialog disposes itself when the credits are too low, and Mono's ShowDialog then throws.
+    ''' </summary>
+    Private Sub AutoPlay_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutoPlay_Button.Click
+        AutoPlayTotalBet = iTotalBet
+        bAutoPlayMode = False
+        Try
+            FC_AutoPlayFrm.ShowDialog()
+        Catch ex As ObjectDisposedException
+        End Try
+        If bAutoCancel Or Not bAutoPlayMode Then
+            bAutoPlayMode = False
+            EnableLowerButtons()
+            Exit Sub
+        End If
+
+        DisableLowerButtons()
+        AutoPlayFrame.Visible = True
+        AutoPlayProgress.Minimum = 0
+        AutoPlayProgress.Maximum = CInt(dNumberOfPlays)
+        For iPlay = 1 To CInt(dNumberOfPlays)
+            If dCredits < iTotalBet Then Exit For
+            Start_Button_Click(Start_Button, e)
+            AutoPlayProgress.Value = iPlay
+            AutoStatsLabel.Text = "Game " & iPlay & " of " & CInt(dNumberOfPlays)
+            Application.DoEvents()
+        Next
+        bAutoPlayMode = False
+        EnableLowerButtons()
+        MarkingDisplayCaption.Text = "Game Over"
+    End Sub
+
+    Private Sub AutoPlay_Button_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles AutoPlay_Button.MouseDown
+        AutoPlay_Button.Image = My.Resources.FC_autoplaydown
+    End Sub
+#End Region
+
+#Region "Speed, Header, Keys and Cash Out"
+    Private Sub SpeedControl_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpeedControl.Scroll
+        lGameSpeed = 550 - SpeedControl.Value
+    End Sub
+
+    ''' <summary>
+    ''' Cycles the series header images until cancelled, setting the picture through Invoke.
+    ''' </summary>
+    Private Sub FCHeaderThread_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles FCHeaderThread.DoWork
+        Dim iImage As Integer
+        Do Until FCHeaderThread.CancellationPending
+            Try
+                Invoke(New MethodInvoker(Sub() FCSeriesHeader.Image = FCSeriesImages(iImage)))
+            Catch ex As Exception
+                Exit Do
+            End Try
+            iImage = (iImage + 1) Mod 18
+            System.Threading.Thread.Sleep(1500)
+        Loop
+    End Sub
+
+    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
+        Me.WindowState = FormWindowState.Minimized
+    End Sub
+
+    Private Sub FourCard_Frm_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.Space Then bPayNow = True
+    End Sub
+
+    Private Sub CashOut_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CashOut_Button.Click
+        Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' Cash Out and closing the window both end here: the cards and statistics are saved and the
+    ''' launcher comes back with the credits.
+    ''' </summary>
+    Private Sub FourCard_Frm_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        FCHeaderThread.CancelAsync()
+        SaveKenoSettings()
+        LoaderFrm.Show()
+    End Sub
+#End Region
 End Class

@@ -114,4 +114,11 @@ Partial Public Class FourCard_Frm
     ''' </summary>
     Private dTotalKenoDealt, dTotalKenoWon, dTotalKenoLost As Double
     Private bNewKenoGame As Boolean
+    ''' <summary>
+    ''' The pay table (spots marked - 1, spots hit - 1), the per-ball delay in milliseconds and the
+    ''' round flags, held on the form as ClassicKenoFrm holds its own.
+    ''' </summary>
+    Private dPay(9, 9) As Double
+    Private lGameSpeed As Long
+    Private bGameRunning, bNewGame As Boolean
 End Class
