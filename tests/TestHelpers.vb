@@ -25,7 +25,11 @@ Module TestHelpers
         Forms.Classic_FrmAdmin = Nothing
         Forms.HelpFrm = Nothing
         Forms.LoaderFrm = Nothing
-        Global.MegaKenoPlus.My.MySettings.Default.Reset()
+        Dim settings = Global.MegaKenoPlus.My.MySettings.Default
+        For Each p As Configuration.SettingsProperty In settings.Properties
+            settings(p.Name) = Convert.ChangeType(p.DefaultValue, p.PropertyType, Globalization.CultureInfo.InvariantCulture)
+        Next
+        settings.Save()
         For Each f In {"NKVar.dat", "FCKenoSettings.dat"}
             IO.File.Delete(IO.Path.Combine(Microsoft.VisualBasic.FileIO.SpecialDirectories.CurrentUserApplicationData, f))
         Next
@@ -64,8 +68,8 @@ Module TestHelpers
     End Sub
 
     ''' <summary>
-    ''' Runs an action that may open a modal dialog or message box, closes each one that opens and
-    ''' returns their titles and texts.
+    ''' Runs an action that may open a modal dialog or message box, closes each one that opens (or
+    ''' hands it to answer) and returns their titles and texts.
     ''' </summary>
     Function AnswerDialogs(ByVal action As Action, Optional ByVal answer As Action(Of Form) = Nothing) As List(Of String)
         Dim seen As New List(Of String)
@@ -74,8 +78,12 @@ Module TestHelpers
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                                    If Not before.Contains(f) AndAlso f.Visible AndAlso f.Modal Then
-                                       seen.Add(f.Text & ": " & String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)))
+                                       ' A message box keeps its text in a field of its own, not in a control.
+                                       seen.Add(f.Text & ": " & String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)) &
+                                                String.Join(" ", f.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) x.GetValue(f))))
+                                       t.Stop()
                                        If answer IsNot Nothing AndAlso Not f.GetType().Name.Contains("MessageBox") Then answer(f) Else f.Close()
+                                       t.Start()
                                    End If
                                Next
                            End Sub
