@@ -25,12 +25,20 @@ Module GlobalRoutines
     End Sub
 
     ''' <summary>
+    ''' Mono plays through ALSA, and with no sound card its player never returns, so sound is
+    ''' played only where a card is present.
+    ''' </summary>
+    Private ReadOnly bSoundCard As Boolean = Environment.OSVersion.Platform <> PlatformID.Unix OrElse IO.Directory.Exists("/dev/snd")
+
+    ''' <summary>
     ''' Plays a sound file beside the program without waiting. A missing file or sound card is
     ''' ignored: the game goes on silent.
     ''' </summary>
     Sub PlaySound(ByVal file As String)
+        Dim path As String = IO.Path.Combine(My.Application.Info.DirectoryPath, file)
+        If Not bSoundCard OrElse Not IO.File.Exists(path) Then Exit Sub
         Try
-            My.Computer.Audio.Play(IO.Path.Combine(Application.StartupPath, file), AudioPlayMode.Background)
+            My.Computer.Audio.Play(path, AudioPlayMode.Background)
         Catch
         End Try
     End Sub

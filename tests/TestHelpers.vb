@@ -95,4 +95,19 @@ Module TestHelpers
         End Try
         Return seen
     End Function
+
+    ''' <summary>
+    ''' Runs an action while the Space key is pressed on the form every 100 ms, skipping the
+    ''' count-ups as a player does.
+    ''' </summary>
+    Sub PressingSpace(ByVal f As Form, ByVal action As Action)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub() Raise(f, "OnKeyDown", New KeyEventArgs(Keys.Space))
+        t.Start()
+        Try
+            action()
+        Finally
+            t.Stop()
+        End Try
+    End Sub
 End Module
