@@ -1094,6 +1094,8 @@ Partial Public Class FourCard_Frm
             FC_AutoPlayFrm.ShowDialog()
         Catch ex As ObjectDisposedException
         End Try
+        ' Mono leaves the owner disabled when a modal dialog disposes itself instead of closing.
+        Enabled = True
         If bAutoCancel Or Not bAutoPlayMode Then
             bAutoPlayMode = False
             EnableLowerButtons()

@@ -46,17 +46,19 @@ Module TestHelpers
 
     Sub Raise(ByVal c As Control, ByVal name As String, Optional ByVal e As EventArgs = Nothing)
         If e Is Nothing Then e = If(name.StartsWith("OnMouse"), New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0), EventArgs.Empty)
-        GetType(Control).GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {e})
+        ' Pumping after a handler that disposes a modal dialog would swallow the end of its loop.
         Application.DoEvents()
+        c.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {e})
     End Sub
 
     ''' <summary>
     ''' A press and release with a click between, as a mouse gives them.
     ''' </summary>
     Sub Click(ByVal c As Control)
-        Raise(c, "OnMouseDown")
-        Raise(c, "OnClick")
-        Raise(c, "OnMouseUp")
+        For Each name In {"OnMouseDown", "OnClick", "OnMouseUp"}
+            If c.IsDisposed Then Exit Sub
+            Raise(c, name)
+        Next
     End Sub
 
     Function Field(ByVal o As Object, ByVal name As String) As Object
