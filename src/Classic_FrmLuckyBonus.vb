@@ -537,7 +537,7 @@ Public Class Classic_FrmLuckyBonus
         Next I
 
         For I = HighNumber To 0 Step -1
-            RandomIndex = Int(I * Rnd())
+            RandomIndex = Int((I + 1) * Rnd())
             LuckyNumbers(HighNumber - I) = arrReels(RandomIndex)
             ' The last unpicked value moves into the slot just taken, so arrReels(0..I-1) always
             ' holds the values not yet drawn. LuckyNumbers ends up a permutation of 0 to 7, so the

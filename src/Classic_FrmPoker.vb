@@ -487,7 +487,7 @@ Partial Public Class Classic_FrmPoker
         ' slot from NumberArray(i). The pool shrinks by one each time, so Deck ends as a
         ' permutation of 0..DeckOption with no repeats.
         For i = J To 0 Step -1
-            Temp = CInt(Int(i * Rnd()))
+            Temp = CInt(Int((i + 1) * Rnd()))
             Deck(J - i) = NumberArray(Temp)
             NumberArray(Temp) = NumberArray(i)
         Next
@@ -1647,12 +1647,14 @@ ErrorHandler:
         ' Each of low+1 to low+4 adds at most once, so a hand with a pair cannot reach 5 without a
         ' joker.
         Count1 = 1
-
+        ' With an ace and a lowest card of 3, a joker can stand for the 2: the search then starts
+        ' from 2 without counting it, and the joker is counted below.
+        If HighCard = 3 And Array.IndexOf(PlayCards, 14) >= 0 Then HighCard = 2 : Count1 = 0
 
         If HighCard = 2 Then
             For inthand = 0 To 4
                 If PlayCards(inthand) = 14 Then
-                    Count1 = 2
+                    Count1 = Count1 + 1
                     method = 1
                     GoTo 5
                 End If
@@ -1745,12 +1747,12 @@ ErrorHandler:
                 WlCount = WlCount - 1
             Else
                 If PlayCards(1) <> PlayCards(0) + 1 Then
-                    Exit Sub
+                    GoTo ExitSub
                 End If
             End If
         Else
             If PlayCards(1) <> PlayCards(0) + 1 Then
-                Exit Sub
+                GoTo ExitSub
             End If
         End If
         If PlayCards(0) = cstCard10 Then
@@ -1765,6 +1767,11 @@ ErrorHandler:
                 RoyalHigh = cstCard10
             End If
         End If
+' PlayCards is put back in screen order, as CheckForFlush and CheckForPairs do.
+ExitSub:
+        For i = 0 To 4
+            PlayCards(i) = TempPlayCards(i)
+        Next i
     End Sub
 
     ''' <summary>
@@ -2247,6 +2254,8 @@ ErrorHandler:
     Private Sub LuckySevenBonus()
         iLuckyBet = PlayersBet
         Classic_FrmLuckyBonus.ShowDialog()
+        ' Mono leaves the owner disabled when a modal dialog disposes itself instead of closing.
+        Enabled = True
     End Sub
 
     ''' <summary>
@@ -2509,7 +2518,7 @@ ErrorHandler:
         Dim HighCard As Integer
         HighCard = 14
         For inthand = 0 To 4
-            ' HighCard ends as the lowest non-deuce rank. When that is 3 or 4 and an ace is
+            ' HighCard ends as the lowest non-deuce rank. When that is 3, 4 or 5 and an ace is
             ' present, the ace-low straight is counted instead. A,3,4,5,2 gives 1 + 1 + 1 + 1 + 1
             ' = 5.
             If PlayCards(inthand) < HighCard And PlayCards(inthand) > 2 Then
@@ -2519,7 +2528,7 @@ ErrorHandler:
         Next inthand
         intStraight = 1 ' find the lowest card in our hand
 
-        If HighCard = 3 Or HighCard = 4 Then
+        If HighCard = 3 Or HighCard = 4 Or HighCard = 5 Then
             For inthand = 0 To 4
                 If PlayCards(inthand) = 2 Then
                     intCount = 1
