@@ -5,7 +5,7 @@ set -uo pipefail
 cd "$(dirname "$0")/.."
 dotnet build tests/MegaKenoPlus.Tests.vbproj -nologo -v quiet || exit 1
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
-MONO_IOMAP=all xvfb-run -a mono "$runner" tests/bin/Debug/net48/MegaKenoPlus.Tests.dll -noshadow "$@" | tee /tmp/xunit-summary.txt
+FONTCONFIG_FILE=$PWD/fonts.conf MONO_IOMAP=all xvfb-run -a mono "$runner" tests/bin/Debug/net48/MegaKenoPlus.Tests.dll -noshadow "$@" | tee /tmp/xunit-summary.txt
 line=$(grep -E "Total: [0-9]+" /tmp/xunit-summary.txt | tail -1)
 [ -n "$line" ] || { echo "0 passed, 1 failed"; exit 1; }
 total=$(sed -E 's/.*Total: ([0-9]+).*/\1/' <<<"$line")
