@@ -10,8 +10,8 @@ Partial Public Class Classic_FrmMultiPoker
             ' TurnOver True means the last round is finished and this click deals. False means
             ' this click draws.
             If TurnOver = True Then
-                Array.Clear(iCountPerHand, 0, 8)
-                Array.Clear(dPerHandPay, 0, 8)
+                Array.Clear(iCountPerHand, 0, iCountPerHand.Length)
+                Array.Clear(dPerHandPay, 0, dPerHandPay.Length)
                 BigDisplay.Image = Nothing
                 For D = 0 To 8
                     HandDisplays(D).Visible = False
@@ -22,7 +22,7 @@ Partial Public Class Classic_FrmMultiPoker
                 PlayersWinLabel.Text = ""
                 ' This leaves before any deduction. Buttons are re-enabled because DisableButtons
                 ' already ran.
-                If PlayersBet > dPokerCredits Then
+                If PlayersBet * (iNumberOfDecks + 1) > dPokerCredits Then
                     EnableButtons()
                     Exit Sub
                 Else
@@ -130,6 +130,9 @@ Partial Public Class Classic_FrmMultiPoker
 
         ' Held main-hand cards are collected so DrawnCards can skip them. Each small hand has its
         ' own shuffled deck, so a held card copied into it may also lie further down that deck.
+        ' Cards held in an earlier round are cleared first.
+        Array.Clear(HeldValue, 0, HeldValue.Length)
+        Array.Clear(HeldSuite, 0, HeldSuite.Length)
         For card = 0 To 4
             If DrawHold(49, card) = True Then
                 HeldValue(AA) = CardValues(49, card)
@@ -154,6 +157,9 @@ Partial Public Class Classic_FrmMultiPoker
             Next card
         Next Y
 
+        ' The dealt main hand's score is cleared, so only the final hands are paid.
+        Array.Clear(HandValue, 0, HandValue.Length)
+        Array.Clear(DecksWon, 0, DecksWon.Length)
         For Y = 0 To iNumberOfDecks
             CheckForHands(Y)
         Next Y
@@ -358,9 +364,9 @@ START_LINE:
             Next L
             ' This picks a random unplaced ID from the pool 0 to A and moves the last pool entry
             ' into the gap, so every ID is placed exactly once. Rnd() is below 1, so S1 ranges
-            ' from 0 to A - 1 and is 0 when A is 0.
+            ' from 0 to A.
             Do While A >= 0
-                S1 = Int(A * Rnd())
+                S1 = Int((A + 1) * Rnd())
                 Deck(INCT, DeckOption - A) = ShuffleDeck(S1)
                 ShuffleDeck(S1) = ShuffleDeck(A)
                 A -= 1
@@ -541,7 +547,7 @@ START_LINE:
         If WildCard AndAlso PlayCards(z, 1) = PlayCards(z, 0) + 2 Then
             W = W - 1
         ElseIf PlayCards(z, 1) <> PlayCards(z, 0) + 1 Then
-            Exit Sub
+            GoTo ExitSub
         End If
         If PlayCards(z, 0) = 10 Then
             RoyalHigh = 10
@@ -550,6 +556,11 @@ START_LINE:
             If PlayCards(z, 0) = 11 Then RoyalHigh = 10
             If WildCount > 1 And PlayCards(z, 0) = 12 Then RoyalHigh = 10
         End If
+        ' PlayCards is put back in screen order, as CheckForFlush and CheckForPairs do.
+ExitSub:
+        For i = 0 To 4
+            PlayCards(z, i) = TempPlayCards(z, i)
+        Next i
     End Sub
     ''' <summary>
     ''' Jokers (40) never become the lowest card. Each needed rank counts once, each joker adds one,
