@@ -305,7 +305,7 @@ Partial Public Class Classic_frmStats
         dSBKenoProgressiveCount = dProgressiveMinSuperBallKeno
         BackupProgressive()
         ProgAmountLabel(1).Text = Format(dSBKenoProgressiveCount / 4 * 0.01, "$###,###,##0.00")
-        TabPage3_Click(vbNull, e)
+        TabPage2_Click(vbNull, e)
     End Sub
 
     Private Sub ResetProgressive2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetProgressive2.Click

@@ -36,6 +36,9 @@ Public Class LoaderFrm
     ''' progressive values.
     ''' </summary>
     Private Sub LoaderFrm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Amounts are shown with a literal dollar sign and read back with IsNumeric and CDbl, which
+        ' follow the culture, so the program runs in US English whatever the machine's culture.
+        Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.GetCultureInfo("en-US")
         'This section is responsible for loading the stats
         LoadProgressive()
         LoadTotals()

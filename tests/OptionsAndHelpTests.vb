@@ -20,6 +20,15 @@ Public Class OptionsAndHelpTests
         Assert.Equal(5080.0, Global.MegaKenoPlus.My.MySettings.Default.dCredits)
         Assert.True(Global.MegaKenoPlus.My.MySettings.Default.bSoundEnabled)
         Assert.False(Global.MegaKenoPlus.My.MySettings.Default.bToolTips)
+        Dim afterReset As String = Nothing
+        AnswerDialogs(Sub() Click(launcher.CashButton),
+                      Sub(admin)
+                          DirectCast(admin, Global.MegaKenoPlus.Classic_FrmAdmin).ResetSettingsButton.PerformClick()
+                          afterReset = launcher.PlayerCash.Text
+                          DirectCast(admin, Global.MegaKenoPlus.Classic_FrmAdmin).CloseAdminButton.PerformClick()
+                      End Sub)
+        Assert.Equal("$1,250.00", afterReset)
+        Assert.Equal(5000.0, Global.MegaKenoPlus.My.MySettings.Default.dCredits)
     End Sub
 
     <Fact>
