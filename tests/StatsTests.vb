@@ -45,6 +45,7 @@ Public Class StatsTests
         Assert.Equal(800000.0, Settings.dNKenoProgressiveCount)
         Assert.Equal(800000.0, Settings.dProgressiveMinNormalKeno)
         Assert.Equal("$2,000.00", launcher.KenoProgLabel.Text)
+        Assert.True(launcher.Enabled)
     End Sub
 
     <Fact>
