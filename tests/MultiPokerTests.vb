@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 Public Class MultiPokerTests
     Private Function OpenMulti(ByVal coin As Integer) As Global.MegaKenoPlus.Classic_FrmMultiPoker
         Dim launcher = OpenLauncher()

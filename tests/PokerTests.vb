@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 Public Class PokerTests
     Private Const LPoker = 5, DWPoker = 6
 
