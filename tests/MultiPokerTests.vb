@@ -21,10 +21,6 @@ Public Class MultiPokerTests
         Return DirectCast(Field(multi, name), Integer(,))
     End Function
 
-    Private Sub Run(ByVal multi As Form, ByVal name As String, ByVal ParamArray args() As Object)
-        multi.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(multi, args)
-    End Sub
-
     ''' <summary>
     ''' The main hand draws its replacements from places 5 to 9 of its own deck.
     ''' </summary>

@@ -18,10 +18,6 @@ Public Class PokerTests
         Return DirectCast(Field(poker, name), Integer())
     End Function
 
-    Private Function Run(ByVal poker As Form, ByVal name As String) As Object
-        Return poker.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(poker, Nothing)
-    End Function
-
     ''' <summary>
     ''' The replacements a draw takes come from deck places 5 to 9, one per screen position: these
     ''' are set to the given cards.

@@ -63,6 +63,10 @@ Module TestHelpers
         Return o.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(o)
     End Function
 
+    Function Run(ByVal o As Object, ByVal name As String, ByVal ParamArray args() As Object) As Object
+        Return o.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(o, args)
+    End Function
+
     Sub SetField(ByVal o As Object, ByVal name As String, ByVal value As Object)
         o.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).SetValue(o, value)
     End Sub
