@@ -15,7 +15,7 @@ Public Class FourCardTests
     Private Sub MarkCard(ByVal fc As Global.MegaKenoPlus.FourCard_Frm, ByVal ParamArray spots() As Integer)
         Click(fc.MarkCards_Button)
         For Each s In spots
-            Click(DirectCast(Field(fc, "MainPicBox"), PictureBox())(s))
+            ClickShown(DirectCast(Field(fc, "MainPicBox"), PictureBox())(s))
         Next
     End Sub
 
@@ -36,10 +36,10 @@ Public Class FourCardTests
     <Fact>
     Public Sub SpotsAreMarkedOnTwoCards()
         Dim fc = OpenFourCard()
-        MarkCard(fc, 1, 2, 3)
+        MarkCard(fc, 1, 45, 3)
         MarkCard(fc, 3, 4)
         Dim marked = DirectCast(Field(fc, "bSpotsMarked"), Boolean(,))
-        Assert.True(marked(0, 1) And marked(0, 3) And marked(1, 3) And marked(1, 4))
+        Assert.True(marked(0, 1) And marked(0, 45) And marked(0, 3) And marked(1, 3) And marked(1, 4))
         Assert.False(marked(1, 1))
         Assert.Equal(2, DirectCast(Field(fc, "iMarkedTotal"), Integer())(3))
         Assert.Equal("3", fc.SpotsMarkedCards_Label0.Text)

@@ -59,6 +59,14 @@ Module TestHelpers
         Next
     End Sub
 
+    ''' <summary>
+    ''' Clicks what its form shows at the centre of the control, as the mouse does: a control that
+    ''' covers it takes the click.
+    ''' </summary>
+    Sub ClickShown(ByVal c As Control)
+        Click(c.Parent.GetChildAtPoint(New Point(c.Left + c.Width \ 2, c.Top + c.Height \ 2)))
+    End Sub
+
     Function Field(ByVal o As Object, ByVal name As String) As Object
         Return o.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(o)
     End Function
