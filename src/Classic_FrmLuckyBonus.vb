@@ -561,7 +561,7 @@ Public Class Classic_FrmLuckyBonus
 
     Private Sub ExitButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitButton.Click
 
-        ' Disposing the form closes it and ends the bonus round.
-        Me.Dispose()
+        ' Closing the form ends the bonus round.
+        Me.Close()
     End Sub
 End Class

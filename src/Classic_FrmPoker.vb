@@ -2254,8 +2254,7 @@ ExitSub:
     Private Sub LuckySevenBonus()
         iLuckyBet = PlayersBet
         Classic_FrmLuckyBonus.ShowDialog()
-        ' Mono leaves the owner disabled when a modal dialog disposes itself instead of closing.
-        Enabled = True
+        Classic_FrmLuckyBonus.Dispose()
     End Sub
 
     ''' <summary>

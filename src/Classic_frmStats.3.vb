@@ -281,8 +281,9 @@ Partial Public Class Classic_frmStats
         hTemp = hTemp * 0.01
         LoaderFrm.DeuceProgLabel.Text = Format(hTemp, "$###,###,##0.00")
 
-        ' Disposing the form ends it, so it has to be created again to show it next time.
-        Me.Dispose()
+        ' Closing the form ends it; the launcher then disposes it, so it is created again to show it
+        ' next time.
+        Me.Close()
 
     End Sub
 

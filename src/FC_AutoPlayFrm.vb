@@ -22,7 +22,7 @@ Public Class FC_AutoPlayFrm
         If dMaxAutoPlays < 2 Then
             MsgBox("Sorry You Do Not Have Enough Money For AutoPlay", , "Heartbreak Hotel")
             bAutoCancel = True
-            MyBase.Dispose()
+            MyBase.Close()
             Exit Sub
         End If
 
@@ -95,7 +95,7 @@ Public Class FC_AutoPlayFrm
 
     Private Sub AutoCancelButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutoCancelButton.Click
         bAutoCancel = True
-        MyBase.Dispose()
+        MyBase.Close()
     End Sub
 
     Private Sub RunAutoButton_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles RunAutoButton.MouseDown
@@ -108,6 +108,6 @@ Public Class FC_AutoPlayFrm
         RunAutoButton.Image = Nothing
         ' Autoplay starts on mouse release, not press. The flag is set before the dialog closes.
         bAutoPlayMode = True
-        MyBase.Dispose()
+        MyBase.Close()
     End Sub
 End Class

@@ -1084,18 +1084,13 @@ Partial Public Class FourCard_Frm
 
 #Region "Auto Play"
     ''' <summary>
-    ''' Opens the auto-play dialog for the current bet and plays the chosen number of rounds. The
-    ''' dialog disposes itself when the credits are too low, and Mono's ShowDialog then throws.
+    ''' Opens the auto-play dialog for the current bet and plays the chosen number of rounds.
     ''' </summary>
     Private Sub AutoPlay_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutoPlay_Button.Click
         AutoPlayTotalBet = iTotalBet
         bAutoPlayMode = False
-        Try
-            FC_AutoPlayFrm.ShowDialog()
-        Catch ex As ObjectDisposedException
-        End Try
-        ' Mono leaves the owner disabled when a modal dialog disposes itself instead of closing.
-        Enabled = True
+        FC_AutoPlayFrm.ShowDialog()
+        FC_AutoPlayFrm.Dispose()
         If bAutoCancel Or Not bAutoPlayMode Then
             bAutoPlayMode = False
             EnableLowerButtons()

@@ -174,8 +174,7 @@ Public Class LoaderFrm
 
     Private Sub StatsButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatsButton.Click
         Classic_frmStats.ShowDialog()
-        ' Mono leaves the owner disabled when a modal dialog disposes itself instead of closing.
-        Enabled = True
+        Classic_frmStats.Dispose()
     End Sub
     Private Sub HelpButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Help_Button.Click
         ' GameNumber is reused to open help, so it no longer holds the last game launched.
