@@ -31,8 +31,8 @@ Public Class FC_AutoPlayFrm
         ' Maximum is set before Minimum. It is never below 2 here, so the range stays valid.
         AutoPlaySlider.Maximum = CInt(dMaxAutoPlays)
         AutoPlaySlider.Minimum = 2
-        ' The slider starts at half the maximum.
-        dNumberOfPlays = dMaxAutoPlays / 2
+        ' The slider starts at half the maximum, rounded as the label shows it.
+        dNumberOfPlays = Math.Round(dMaxAutoPlays / 2, MidpointRounding.AwayFromZero)
         AutoPlaySlider.Value = dNumberOfPlays
         AmountOfAutoPlayLabel.Text = Format(dNumberOfPlays, "###,###,###,##0")
         ' The knob sits at x=133 when fast mode is off and at x=71 when it is on, the same spots

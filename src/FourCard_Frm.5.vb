@@ -859,7 +859,7 @@ Partial Public Class FourCard_Frm
 
     ''' <summary>
     ''' Toggles a spot on a card. Marking stops at iMaxMarked spots, and a card left with fewer
-    ''' than two spots loses its bet.
+    ''' than two spots loses its bet, unless the marking options are re-marking it.
     ''' </summary>
     Private Sub MarkSpot(ByVal Card As Integer, ByVal Spot As Integer)
         If bSpotsMarked(Card, Spot) Then
@@ -867,7 +867,7 @@ Partial Public Class FourCard_Frm
             iAmountMarked(Card, Spot) = 0
             iTotalSpotsPerCard(Card) -= 1
             iMarkedTotal(Spot) -= 1
-            If iTotalSpotsPerCard(Card) < 2 Then iAmountBetPerBoard(Card) = 0
+            If iTotalSpotsPerCard(Card) < 2 And Not bAutoMarking Then iAmountBetPerBoard(Card) = 0
         ElseIf iTotalSpotsPerCard(Card) < iMaxMarked Then
             bSpotsMarked(Card, Spot) = True
             iAmountMarked(Card, Spot) = 1
@@ -910,6 +910,7 @@ Partial Public Class FourCard_Frm
         CoverPanel(iActiveCard).Visible = False
         CardLight(iActiveCard).Visible = True
         CardLight(iActiveCard).Image = CardLightImage(iActiveCard)
+        AutoPlayFrame.Visible = False
         For lpx = 0 To 4
             MarkEmOptionsImage(lpx).Visible = True
         Next
@@ -952,6 +953,7 @@ Partial Public Class FourCard_Frm
                     MarkSpot(card, iDrawNumbersA(lpx))
                 Next
             End If
+            If iTotalSpotsPerCard(card) < 2 Then iAmountBetPerBoard(card) = 0
         Next
         bAutoMarking = False
         ResetDisplays()

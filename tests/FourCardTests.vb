@@ -75,34 +75,54 @@ Public Class FourCardTests
     End Sub
 
     <Fact>
-    Public Sub AutoPlayRunsTheChosenRounds()
+    Public Sub AutoPlayRunsTheRoundsShownAndLeavesTheCardsToBeMarked()
         Dim fc = OpenFourCard()
         MarkCard(fc, 10, 11, 12)
         Click(fc.BetOne_Button)
-        Dim before = dCredits
+        ' Six credits at a bet of one leave five rounds; the dialog offers half of them.
+        dCredits = 6
+        Dim offered As String = Nothing
         Dim shown = AnswerDialogs(Sub() Click(fc.AutoPlay_Button),
                                   Sub(dialog)
                                       Dim auto = DirectCast(dialog, Global.MegaKenoPlus.FC_AutoPlayFrm)
-                                      auto.AutoPlaySlider.Value = 3
-                                      Raise(auto.AutoPlaySlider, "OnScroll")
+                                      offered = auto.AmountOfAutoPlayLabel.Text
                                       Click(auto.FastModeONOFF0)
                                       Click(auto.RunAutoButton)
                                   End Sub)
         Assert.Single(shown)
-        Assert.Equal(3, fc.AutoPlayProgress.Value)
-        Assert.Equal(3.0, Field(fc, "dTotalKenoDealt"))
+        Assert.Equal(CDbl(offered), Field(fc, "dTotalKenoDealt"))
         Assert.False(bAutoPlayMode)
         Assert.True(fc.Start_Button.Enabled)
 
+        ' Random This Board re-marks the card with as many spots and keeps its bet.
+        Click(fc.MarkCards_Button)
+        ClickShown(fc.MarkEmOptionsImage4)
+        Assert.Equal(3, DirectCast(Field(fc, "iTotalSpotsPerCard"), Integer())(0))
+        Assert.Equal(1, DirectCast(Field(fc, "iAmountBetPerBoard"), Integer())(0))
+
         Dim cancelled = AnswerDialogs(Sub() Click(fc.AutoPlay_Button), Sub(dialog) Click(DirectCast(dialog, Global.MegaKenoPlus.FC_AutoPlayFrm).AutoCancelButton))
         Assert.Single(cancelled)
-        Assert.Equal(3.0, Field(fc, "dTotalKenoDealt"))
+        Assert.Equal(CDbl(offered), Field(fc, "dTotalKenoDealt"))
+        Assert.True(fc.Enabled)
+        Click(fc.CashOut_Button)
+        Assert.True(Forms.LoaderFrm.Enabled)
+    End Sub
 
+    <Fact>
+    Public Sub AutoPlayRefusedForTooFewCreditsLeavesTheGamePlayable()
+        Dim fc = OpenFourCard()
+        MarkCard(fc, 10, 11, 12)
+        Click(fc.BetOne_Button)
         dCredits = 2
         Dim refused = AnswerDialogs(Sub() Click(fc.AutoPlay_Button))
         Assert.Contains(refused, Function(text) text.Contains("Not Have Enough Money"))
-        Assert.Equal(3.0, Field(fc, "dTotalKenoDealt"))
-        Assert.True(fc.MarkCards_Button.Enabled)
+        Assert.Equal(0.0, Field(fc, "dTotalKenoDealt"))
+        Assert.Contains(fc, Application.OpenForms.Cast(Of Form)())
+        Assert.True(fc.Enabled)
+        MarkCard(fc, 30, 31)
+        Assert.Equal("2", fc.SpotsMarkedCards_Label1.Text)
+        Click(fc.CashOut_Button)
+        Assert.True(Forms.LoaderFrm.Enabled)
     End Sub
 
     <Fact>
