@@ -370,7 +370,11 @@ Partial Public Class ClassicKenoFrm
     Private Sub StartButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartButton.Click
         StopMidi()
         bMarkingCards = False
-        If iTotalMarked < 2 And iAmountBet > 0 Then Exit Sub
+        If iTotalMarked < 2 And iAmountBet > 0 Then
+            ' Bet Max switched every button off before calling here.
+            EnableButtons()
+            Exit Sub
+        End If
         WinnerPic.Visible = False
         TouchToPlay.Visible = False
         bSuperPay = False

@@ -930,7 +930,11 @@ Partial Public Class Classic_FrmPoker
                         Case DWPoker
                             For intValue = 0 To 9
                                 PayRowDeuces(intValue).ForeColor = Color.Yellow
-                                PayRowDeuces(intValue).Text = Format((PayScale(intValue) * iMultiplier * PlayersBet), "###,##0.00")
+                                If intValue = 9 And PlayersBet > 7 Then
+                                    PayRowDeuces(intValue).Text = "JackPot"
+                                Else
+                                    PayRowDeuces(intValue).Text = Format((PayScale(intValue) * iMultiplier * PlayersBet), "###,##0.00")
+                                End If
                             Next
                             If PlayersBet < 20 Then
                                 LowerControl(4).Image = My.Resources.pkbetuplit

@@ -466,6 +466,7 @@ Partial Public Class Classic_frmStats
         TotalWonLabel(0).Text = Format(TempWon * 0.25, "$###,###,##0.00")
         TotalDealtLabel(0).Text = Format(TempDealt, "###,###,##0")
 
+        TempPercent = 0
         If TempLost < 1 Then
             TempPercent = 0.23456
         End If
@@ -473,8 +474,6 @@ Partial Public Class Classic_frmStats
             TempPercent = 0.23456
         End If
 
-        ' TempPercent is not declared in this method, so a marker value left from an earlier call
-        ' also leads to N/A.
         If TempPercent <> 0.23456 Then
             TempPercent = TempWon / TempLost
         End If

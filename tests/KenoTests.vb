@@ -57,14 +57,22 @@ Public Class KenoTests
     End Sub
 
     <Fact>
-    Public Sub StartWithTooFewSpotsPlaysNothing()
+    Public Sub BetMaxWithTooFewSpotsPlaysNothingAndTheGameGoesOn()
         Dim keno = OpenKeno(False)
-        Click(Box(keno, 5))
+        For i = 5 To 7
+            Click(Box(keno, i))
+        Next
         Click(keno.BetOneButton)
+        PressingSpace(keno, Sub() Click(keno.StartButton))
+        Click(Box(keno, 6))
+        Click(Box(keno, 7))
+        Assert.True(keno.BetMaxButton.Enabled)
         Dim before = dCredits
-        Click(keno.StartButton)
+        Click(keno.BetMaxButton)
         Assert.Equal(before, dCredits)
-        Assert.Equal(0.0, Field(keno, "dTotalBoardsDealt"))
+        Assert.Equal(1.0, Field(keno, "dTotalBoardsDealt"))
+        Assert.True(keno.BetOneButton.Enabled)
+        Assert.True(keno.CashOutButton.Enabled)
     End Sub
 
     <Fact>

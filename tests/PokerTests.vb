@@ -80,6 +80,22 @@ Public Class PokerTests
         Assert.True(prize > 0)
         Assert.Equal(before + 2 + prize, Credits(poker))
         Assert.True(poker.Enabled)
+        Click(poker.ExitGameButton)
+        Assert.True(Forms.LoaderFrm.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub TheDeucesRoyalRowShowsTheJackpotFromEightCoins()
+        Dim poker = OpenPoker(DWPoker)
+        Dim royal = DirectCast(Field(poker, "PayRowDeuces"), Label())(9)
+        For i = 1 To 9
+            Click(poker.BetUpButton)
+        Next
+        Assert.Equal("JackPot", royal.Text)
+        Click(poker.BetDownButton)
+        Assert.Equal("JackPot", royal.Text)
+        Click(poker.BetDownButton)
+        Assert.NotEqual("JackPot", royal.Text)
     End Sub
 
     <Fact>

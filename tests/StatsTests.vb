@@ -49,6 +49,19 @@ Public Class StatsTests
     End Sub
 
     <Fact>
+    Public Sub ClassicKenoReturnStaysAfterAnotherGamesProgressiveReset()
+        Dim launcher = OpenLauncher()
+        Settings.NKTotalKenoLost = 400
+        Settings.NKTotalKenoWon = 300
+        WithStats(launcher, Sub(stats)
+                                Click(stats.ResetProgressive1)
+                                Click(stats.ResetProgressive0)
+                                Assert.Equal("75%", stats.ReturnLabel0.Text)
+                                stats.CloseStatsButton.PerformClick()
+                            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TheMultiplierTickedIsSavedAndShownAgain()
         Dim launcher = OpenLauncher()
         WithStats(launcher, Sub(stats)
