@@ -91,6 +91,7 @@ Public Class FourCardTests
                                   End Sub)
         Assert.Single(shown)
         Assert.Equal(CDbl(offered), Field(fc, "dTotalKenoDealt"))
+        Assert.Equal(CInt(offered), fc.AutoPlayProgress.Value)
         Assert.False(bAutoPlayMode)
         Assert.True(fc.Start_Button.Enabled)
 
