@@ -911,6 +911,8 @@ Partial Public Class FourCard_Frm
         CardLight(iActiveCard).Visible = True
         CardLight(iActiveCard).Image = CardLightImage(iActiveCard)
         AutoPlayFrame.Visible = False
+        JackPotPic.Visible = False
+        JackPotTimer.Enabled = False
         For lpx = 0 To 4
             MarkEmOptionsImage(lpx).Visible = True
         Next

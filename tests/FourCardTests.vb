@@ -110,6 +110,20 @@ Public Class FourCardTests
     End Sub
 
     <Fact>
+    Public Sub AfterAJackpotMarkCardsOffersEveryMarkingOption()
+        Dim fc = OpenFourCard()
+        MarkCard(fc, 0, 1, 2, 3, 4)
+        Click(fc.BetOne_Button)
+        ' The first twenty numbers drawn are 0 to 19, so the card catches all five of its spots.
+        Array.Copy(Enumerable.Range(0, 80).ToArray(), iDrawNumbers, 80)
+        PressingSpace(fc, Sub() Run(fc, "DealEm"))
+        Assert.True(fc.JackPotPic.Visible)
+        Click(fc.MarkCards_Button)
+        ClickShown(fc.MarkEmOptionsImage1)
+        Assert.Equal({0, 0, 0, 0}, DirectCast(Field(fc, "iAmountBetPerBoard"), Integer()))
+    End Sub
+
+    <Fact>
     Public Sub AutoPlayRefusedForTooFewCreditsLeavesTheGamePlayable()
         Dim fc = OpenFourCard()
         MarkCard(fc, 10, 11, 12)

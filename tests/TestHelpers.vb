@@ -64,7 +64,7 @@ Module TestHelpers
     ''' covers it takes the click.
     ''' </summary>
     Sub ClickShown(ByVal c As Control)
-        Click(c.Parent.GetChildAtPoint(New Point(c.Left + c.Width \ 2, c.Top + c.Height \ 2)))
+        Click(c.Parent.GetChildAtPoint(New Point(c.Left + c.Width \ 2, c.Top + c.Height \ 2), GetChildAtPointSkip.Invisible))
     End Sub
 
     Function Field(ByVal o As Object, ByVal name As String) As Object
