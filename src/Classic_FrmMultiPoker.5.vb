@@ -706,8 +706,8 @@ Partial Public Class Classic_FrmMultiPoker
             BetOneEachButton.Enabled = False
         End If
 
-        ' This needs more than 245 credits (49 × 5).
-        If (iNumberOfDecks * 5 < dPokerCredits) Then
+        ' This needs at least 250 credits (50 × 5).
+        If ((iNumberOfDecks + 1) * 5 <= dPokerCredits) Then
             BetMaxButton.Enabled = True
         Else
             BetMaxButton.Enabled = False

@@ -48,8 +48,8 @@ Partial Public Class Classic_FrmMultiPoker
 
     Private Sub BetMaxButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BetMaxButton.Click
 
-        ' The bet is refused when credits are below five per deck, and nothing happens then.
-        If iNumberOfDecks * 5 > dPokerCredits Then
+        ' The bet is refused when credits are below five per hand, and nothing happens then.
+        If (iNumberOfDecks + 1) * 5 > dPokerCredits Then
 
         Else
 

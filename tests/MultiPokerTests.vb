@@ -109,6 +109,9 @@ Public Class MultiPokerTests
         Click(multi.BetMaxButton)
         Assert.Equal(247.0, Credits(multi))
         Assert.True(CBool(Field(multi, "TurnOver")))
+        Assert.Equal(0, CInt(Field(multi, "PlayersBet")))
+        Run(multi, "EnableButtons")
+        Assert.False(multi.BetMaxButton.Enabled)
     End Sub
 
     <Fact>
