@@ -2145,6 +2145,7 @@ ExitSub:
     End Sub
 
     Private Sub FinishPay()
+        If AmountWon > 100 Then MessageLabel.Text = "Press The Space Bar to Bypass Visual Credit Counting"
 
 
         ' This loop only animates the count-up, one credit per step with a 40 ms delay and a coin
@@ -2236,8 +2237,6 @@ ExitSub:
                 TotalPokerWon = TotalPokerWon + AmountWon
                 dTotalWon += AmountWon
         End Select
-
-        If AmountWon > 100 Then MessageLabel.Text = "Press The Space Bar to Bypass Visual Credit Counting"
 
         If bPokerJackpot = True Then
             AdvanceProgressive(0)
@@ -2804,7 +2803,7 @@ ExitSub:
     End Sub
 
     Private Sub BetUpButton_MouseUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles BetUpButton.MouseUp
-        If (PlayersBet + 1) < 6 Then
+        If (PlayersBet + 1) < 6 Or ((GameNumber = LSPoker Or GameNumber = DWPoker) And (PlayersBet + 1) < 21) Then
 
             BetUpButton.Image = My.Resources.pkbetuplit
         Else
@@ -2814,7 +2813,7 @@ ExitSub:
 
     Private Sub BetDownButton_MouseUp(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles BetDownButton.MouseUp
 
-        If (PlayersBet - 1) < 1 Then
+        If (PlayersBet - 1) >= 1 Then
 
             BetDownButton.Image = My.Resources.pkbetdownlit
         Else
