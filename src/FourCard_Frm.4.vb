@@ -20,8 +20,8 @@ Partial Public Class FourCard_Frm
             ' header or field markers. A full file is 1970 bytes: 4 cards × (4 + 4 + 80 × (1 + 4))
             ' = 1632, plus 80 × 4 = 320 for the marked totals, plus 4 + 4 + 1 + 8 + 1 = 18 for the
             ' trailing fields.
-            Dim mydata As New FileStream(mfile, FileMode.Open)
-            Dim myreader As New BinaryReader(mydata)
+            Using mydata As New FileStream(mfile, FileMode.Open)
+            Using myreader As New BinaryReader(mydata)
             For i = 0 To 3
                 iAmountBetPerBoard(i) = myreader.ReadInt32
                 iTotalSpotsPerCard(i) = myreader.ReadInt32
@@ -41,6 +41,8 @@ Partial Public Class FourCard_Frm
             bNewKenoGame = myreader.ReadBoolean
             myreader.Close()
             mydata.Close()
+            End Using
+            End Using
         Catch ex As Exception
 
         End Try
@@ -58,8 +60,8 @@ Partial Public Class FourCard_Frm
 
         ' Create truncates any existing file, so a failure partway through leaves a partial file
         ' for the next load.
-        Dim mydata As New FileStream(mfile, FileMode.Create)
-        Dim mywriter As New BinaryWriter(mydata)
+        Using mydata As New FileStream(mfile, FileMode.Create)
+        Using mywriter As New BinaryWriter(mydata)
         For i = 0 To 3
             mywriter.Write(iAmountBetPerBoard(i))
             mywriter.Write(iTotalSpotsPerCard(i))
@@ -78,6 +80,8 @@ Partial Public Class FourCard_Frm
         mywriter.Write(bNewKenoGame)
         mywriter.Close()
         mydata.Close()
+        End Using
+        End Using
 
         ' Settings are saved only after the file write succeeds, so an exception above leaves them
         ' unsaved.
