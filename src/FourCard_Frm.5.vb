@@ -154,7 +154,7 @@ Partial Public Class FourCard_Frm
         ' slider from the stored speed instead.
         If bNewKenoGame = False Then
             lGameSpeed = 204
-            SpeedControl.Value = 361
+            SpeedControl.Value = 550 - lGameSpeed
             bNewKenoGame = True
         Else
             ' For example, a stored lGameSpeed of 204 gives a slider value of 346.
@@ -701,7 +701,9 @@ Partial Public Class FourCard_Frm
                             rBoxLocation.Y = YHolder(picnum, lpx)
                             ' Marks drawn through CreateGraphics are not kept by the form, so a
                             ' repaint erases them until this method runs again.
-                            Me.CreateGraphics.DrawImageUnscaledAndClipped(SmallMarkedCheck, rBoxLocation)
+                            Using g As Graphics = Me.CreateGraphics
+                                g.DrawImageUnscaledAndClipped(SmallMarkedCheck, rBoxLocation)
+                            End Using
                         End If
                     Next
 
@@ -712,7 +714,9 @@ Partial Public Class FourCard_Frm
 
                             rBoxLocation.X = XHolder(picnum, lpx)
                             rBoxLocation.Y = YHolder(picnum, lpx)
-                            Me.CreateGraphics.DrawImageUnscaledAndClipped(SmallMarkedCheck, rBoxLocation)
+                            Using g As Graphics = Me.CreateGraphics
+                                g.DrawImageUnscaledAndClipped(SmallMarkedCheck, rBoxLocation)
+                            End Using
                         End If
                     Next
                 End If
@@ -850,7 +854,9 @@ Partial Public Class FourCard_Frm
                 Else
                     MainPicBox(Spot).Image = MarkedCardsChecks(picnum)
                 End If
-                Me.CreateGraphics.DrawImageUnscaledAndClipped(SmallMarkedCheck, rBoxLocation)
+                Using g As Graphics = Me.CreateGraphics
+                    g.DrawImageUnscaledAndClipped(SmallMarkedCheck, rBoxLocation)
+                End Using
             Else
                 Invalidate(rBoxLocation)
             End If
@@ -1034,7 +1040,9 @@ Partial Public Class FourCard_Frm
                         MainPicBox(iNumber).Image = IIf(iMarkedTotal(iNumber) > 1, MultiMarkedHit, HitChecks(card))
                         rBoxLocation.X = XHolder(card, iNumber)
                         rBoxLocation.Y = YHolder(card, iNumber)
-                        Me.CreateGraphics.DrawImageUnscaledAndClipped(SmallHitCheck, rBoxLocation)
+                        Using g As Graphics = Me.CreateGraphics
+                            g.DrawImageUnscaledAndClipped(SmallHitCheck, rBoxLocation)
+                        End Using
                         SpotsHitCards_Label(card).Text = iTotalSpotsHit(card)
                     End If
                 Next
