@@ -1,4 +1,0 @@
-Partial Class ClassicKenoFrm
-    Inherits System.Windows.Forms.Form
-
-End Class
