@@ -6,12 +6,12 @@ Public Class LoaderFrm
     ''' Dispose comes before End because End stops the process without raising Disposed, and the
     ''' Disposed handler is what saves credits, totals and progressives.
     ''' </summary>
-    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CashOutButton.Click
+    Private Sub CashOutButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CashOutButton.Click
         Me.Dispose()
         End
     End Sub
 
-    Private Sub PictureBox2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NormalKenoButton.MouseDown
+    Private Sub NormalKenoButton_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NormalKenoButton.MouseDown
         NormalKenoButton.Image = My.Resources.classickenodown
     End Sub
 
@@ -19,7 +19,7 @@ Public Class LoaderFrm
     ''' The game opens on MouseUp, not Click. The pressed image shows only while the button is held
     ''' down.
     ''' </summary>
-    Private Sub PictureBox2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NormalKenoButton.MouseUp
+    Private Sub NormalKenoButton_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NormalKenoButton.MouseUp
         NormalKenoButton.Image = Nothing
         ' GameNumber and bSuperBallMode are set before Show so they are in place when the shared
         ' keno form opens.
