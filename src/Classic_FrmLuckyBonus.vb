@@ -58,10 +58,10 @@ Public Class Classic_FrmLuckyBonus
 
         ' For any GameNumber other than 4 or 5, dLuckyBonusWon keeps its earlier value.
         Select Case GameNumber
-            Case 4
+            Case LSPoker
                 dLuckyBonusWon = PotValues(Index)
 
-            Case 5
+            Case LPoker
                 dLuckyBonusWon = PotValues(Index) / 4
 
         End Select
@@ -114,9 +114,9 @@ Public Class Classic_FrmLuckyBonus
         ' Pots_ClickSub divides by 4 to undo this. For example, game 5 with bet 2 looks up the 8
         ' To 11 row, and a pot of 24 pays 6.
         Select Case GameNumber
-            Case 4
+            Case LSPoker
                 gTempBet = gTempBet
-            Case 5
+            Case LPoker
                 gTempBet = gTempBet * 4
         End Select
 

@@ -12,10 +12,10 @@ Public Class HelpFrm
             Case 2
                 HelpPic.Image = My.Resources.Help_PowerKeno
                 Text = "Help - Super Ball Keno"
-            Case 5
+            Case LPoker
                 HelpPic.Image = My.Resources.Help_7Poker
                 Text = "Help - Triple 7's Poker"
-            Case 6
+            Case DWPoker
                 HelpPic.Image = My.Resources.Help_DecucePoker
                 Text = "Help - Deuces Wild Poker"
             Case 8

@@ -88,7 +88,7 @@ Public Class LoaderFrm
     Private Sub BigSevenButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BigSevenButton.Click
         ' Deuces Wild opens the same poker form with GameNumber 6, so the number is what tells the
         ' two games apart.
-        GameNumber = 5
+        GameNumber = LPoker
         bDoubleUpGame = False
         Visible = False
         Classic_FrmPoker.Show()
@@ -122,7 +122,7 @@ Public Class LoaderFrm
 
 #Region "Classic Poker DWContinuous"
     Private Sub DeucesWildButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeucesWildButton.Click
-        GameNumber = 6
+        GameNumber = DWPoker
         bDoubleUpGame = False
         Visible = False
         Classic_FrmPoker.Show()
