@@ -701,9 +701,7 @@ Partial Public Class FourCard_Frm
                             rBoxLocation.Y = YHolder(picnum, lpx)
                             ' Marks drawn through CreateGraphics are not kept by the form, so a
                             ' repaint erases them until this method runs again.
-                            Using g As Graphics = Me.CreateGraphics
-                                g.DrawImageUnscaledAndClipped(SmallMarkedCheck, rBoxLocation)
-                            End Using
+                            DrawSmallCheck(SmallMarkedCheck)
                         End If
                     Next
 
@@ -714,9 +712,7 @@ Partial Public Class FourCard_Frm
 
                             rBoxLocation.X = XHolder(picnum, lpx)
                             rBoxLocation.Y = YHolder(picnum, lpx)
-                            Using g As Graphics = Me.CreateGraphics
-                                g.DrawImageUnscaledAndClipped(SmallMarkedCheck, rBoxLocation)
-                            End Using
+                            DrawSmallCheck(SmallMarkedCheck)
                         End If
                     Next
                 End If
@@ -840,6 +836,15 @@ Partial Public Class FourCard_Frm
     End Sub
 
     ''' <summary>
+    ''' Draws a small check at rBoxLocation on a card's mini-board.
+    ''' </summary>
+    Private Sub DrawSmallCheck(ByVal Check As Image)
+        Using g As Graphics = Me.CreateGraphics
+            g.DrawImageUnscaledAndClipped(Check, rBoxLocation)
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' Shows a spot's marks: on the main board the card's own check, or the shared check when
     ''' several cards hold it, and the small check on each card's mini-board.
     ''' </summary>
@@ -854,9 +859,7 @@ Partial Public Class FourCard_Frm
                 Else
                     MainPicBox(Spot).Image = MarkedCardsChecks(picnum)
                 End If
-                Using g As Graphics = Me.CreateGraphics
-                    g.DrawImageUnscaledAndClipped(SmallMarkedCheck, rBoxLocation)
-                End Using
+                DrawSmallCheck(SmallMarkedCheck)
             Else
                 Invalidate(rBoxLocation)
             End If
@@ -1040,9 +1043,7 @@ Partial Public Class FourCard_Frm
                         MainPicBox(iNumber).Image = IIf(iMarkedTotal(iNumber) > 1, MultiMarkedHit, HitChecks(card))
                         rBoxLocation.X = XHolder(card, iNumber)
                         rBoxLocation.Y = YHolder(card, iNumber)
-                        Using g As Graphics = Me.CreateGraphics
-                            g.DrawImageUnscaledAndClipped(SmallHitCheck, rBoxLocation)
-                        End Using
+                        DrawSmallCheck(SmallHitCheck)
                         SpotsHitCards_Label(card).Text = iTotalSpotsHit(card)
                     End If
                 Next
