@@ -39,8 +39,6 @@ Partial Public Class FourCard_Frm
             ' Game speed is stored as a Double, and CLng rounds it back to a whole number.
             lGameSpeed = CLng(myreader.ReadDouble)
             bNewKenoGame = myreader.ReadBoolean
-            myreader.Close()
-            mydata.Close()
             End Using
             End Using
         Catch ex As Exception
@@ -78,8 +76,6 @@ Partial Public Class FourCard_Frm
         mywriter.Write(bFastMode)
         mywriter.Write(CDbl(lGameSpeed))
         mywriter.Write(bNewKenoGame)
-        mywriter.Close()
-        mydata.Close()
         End Using
         End Using
 
