@@ -101,7 +101,7 @@ Public Class MultiPokerTests
     End Sub
 
     <Fact>
-    Public Sub BetMaxIsRefusedWhenTheCreditsDoNotCoverFiftyHands()
+    Public Sub BetMaxAndDealAreRefusedWhenTheCreditsDoNotCoverFiftyHands()
         Dim launcher = OpenLauncher()
         dCredits = 247
         Click(launcher.MultiQuarter)
@@ -112,6 +112,11 @@ Public Class MultiPokerTests
         Assert.Equal(0, CInt(Field(multi, "PlayersBet")))
         Run(multi, "EnableButtons")
         Assert.False(multi.BetMaxButton.Enabled)
+        ' A bet of 5 left standing from the last round is not dealt either.
+        SetField(multi, "PlayersBet", 5)
+        Click(multi.DealDrawButton)
+        Assert.Equal(247.0, Credits(multi))
+        Assert.True(CBool(Field(multi, "TurnOver")))
     End Sub
 
     <Fact>
